@@ -1,0 +1,47 @@
+Public Class ChequeoTests
+    Const Pagina As String = "Antes de empezar conviene saber que el tren nocturno sale de la estación vieja a las diez y llega a la costa cuando amanece sobre el puerto pesquero del norte según dicen los viajeros habituales de la línea"
+
+    <Fact>
+    Public Sub IniciarMarcaCadaArchivoYListaLasFrasesCopiadasConLaUrlEntera()
+        Dim buscador As Stubs.SearchStandIn = Nothing
+        Dim puerto As Integer = buscadorCon(buscador, carpetaCon("pagina.txt", Pagina))
+        Dim archivos As String = carpetaCon(
+            "copiado.txt", "el tren nocturno sale de la estación vieja a las diez y llega a la costa cuando amanece sobre el puerto mi gato duerme en la silla azul del comedor",
+            "original.txt", "mi abuela cultivaba tomates enormes en un rincón del patio y los regalaba a todos los vecinos",
+            "vacio.txt", "")
+        Using form As Form1 = abrirForm1()
+            agregarArchivos(form, {"copiado.txt", "original.txt", "vacio.txt"}.Select(Function(a) Path.Combine(archivos, a)).ToArray())
+            form.iniciarBtn.PerformClick()
+            esperar(Function() form.iniciarBtn.Enabled)
+            Assert.Equal({"33%", "100%", "--"}, columna(form.ListView1, 1))
+            Assert.Equal({"Procesado", "Procesado", "Error al abrir Archivo"}, columna(form.ListView1, 2))
+            Assert.Equal({Path.Combine(archivos, "copiado.txt"), Path.Combine(archivos, "copiado.txt")}, columna(form.ListView2, 0))
+            Assert.Equal({"el tren nocturno sale de la estación vieja a las ", "diez y llega a la costa cuando amanece sobre el "}, columna(form.ListView2, 1))
+            Assert.Equal({"http://127.0.0.1:" & puerto & "/pagina.txt", "http://127.0.0.1:" & puerto & "/pagina.txt"}, columna(form.ListView2, 2))
+        End Using
+        buscador.detener()
+    End Sub
+
+    <Fact>
+    Public Sub DetenerParaTrasLaFraseEnCursoYUnNuevoIniciarRetomaElArchivo()
+        Dim buscador As Stubs.SearchStandIn = Nothing
+        buscadorCon(buscador, carpetaCon("pagina.txt", Pagina))
+        Dim archivos As String = carpetaCon("copiado.txt", Pagina)
+        Using form As Form1 = abrirForm1()
+            agregarArchivos(form, Path.Combine(archivos, "copiado.txt"))
+            form.TrackBar1.Value = 1
+            form.iniciarBtn.PerformClick()
+            ' Detener while the worker waits before its first phrase.
+            Dim enLaEspera As Date = Now.AddMilliseconds(500)
+            esperar(Function() Now > enLaEspera)
+            form.detenerBtn.PerformClick()
+            esperar(Function() form.iniciarBtn.Enabled)
+            Assert.Equal({"--", "En proceso"}, {form.ListView1.Items(0).SubItems(1).Text, form.ListView1.Items(0).SubItems(2).Text})
+            Assert.Equal(1, form.ListView2.Items.Count)
+            form.iniciarBtn.PerformClick()
+            esperar(Function() form.iniciarBtn.Enabled)
+            Assert.Equal({"0%", "Procesado"}, {form.ListView1.Items(0).SubItems(1).Text, form.ListView1.Items(0).SubItems(2).Text})
+        End Using
+        buscador.detener()
+    End Sub
+End Class
