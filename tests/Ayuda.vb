@@ -49,6 +49,13 @@ Module Ayuda
         form.abrirArchivosBtn.PerformClick()
     End Sub
 
+    ' Adds the files and runs Iniciar to its end.
+    Sub chequear(ByVal form As Form1, ParamArray rutas() As String)
+        agregarArchivos(form, rutas)
+        form.iniciarBtn.PerformClick()
+        esperar(Function() form.iniciarBtn.Enabled)
+    End Sub
+
     ' Answers the next dialog that the form opens: types texto in its file name box, if given, and
     ' clicks the button labelled boton.
     Sub responderDialogo(ByVal form As Form, ByVal boton As String, Optional ByVal texto As String = Nothing)

@@ -10,14 +10,19 @@ Public Class ChequeoTests
             "original.txt", "mi abuela cultivaba tomates enormes en un rincón del patio y los regalaba a todos los vecinos",
             "vacio.txt", "")
         Using form As Form1 = abrirForm1()
-            agregarArchivos(form, {"copiado.txt", "original.txt", "vacio.txt"}.Select(Function(a) Path.Combine(archivos, a)).ToArray())
-            form.iniciarBtn.PerformClick()
-            esperar(Function() form.iniciarBtn.Enabled)
+            chequear(form, {"copiado.txt", "original.txt", "vacio.txt"}.Select(Function(a) Path.Combine(archivos, a)).ToArray())
             Assert.Equal({"33%", "100%", "--"}, columna(form.ListView1, 1))
             Assert.Equal({"Procesado", "Procesado", "Error al abrir Archivo"}, columna(form.ListView1, 2))
-            Assert.Equal({Path.Combine(archivos, "copiado.txt"), Path.Combine(archivos, "copiado.txt")}, columna(form.ListView2, 0))
+            Dim copiado As String = Path.Combine(archivos, "copiado.txt")
+            Dim url As String = "http://127.0.0.1:" & puerto & "/pagina.txt"
+            Assert.Equal({copiado, copiado}, columna(form.ListView2, 0))
             Assert.Equal({"el tren nocturno sale de la estación vieja a las ", "diez y llega a la costa cuando amanece sobre el "}, columna(form.ListView2, 1))
-            Assert.Equal({"http://127.0.0.1:" & puerto & "/pagina.txt", "http://127.0.0.1:" & puerto & "/pagina.txt"}, columna(form.ListView2, 2))
+            Assert.Equal({url, url}, columna(form.ListView2, 2))
+            form.Button1.PerformClick()
+            Assert.Equal(String.Concat(columna(form.ListView2, 1).Select(Function(frase) copiado & vbTab & frase & vbTab & url & vbCrLf)), Clipboard.GetText())
+            form.eliminarResLVBtn.PerformClick()
+            form.borrarLv1Btn.PerformClick()
+            Assert.Equal({0, 0}, {form.ListView1.Items.Count, form.ListView2.Items.Count})
         End Using
         buscador.detener()
     End Sub
