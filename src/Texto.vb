@@ -28,6 +28,7 @@ Public Class Texto
     Public Function obtenerFrase(ByVal n As Integer) As String
         Return listaFrases(n)
     End Function
+
     ''' <summary>
     ''' Splits text on single spaces into phrases of cantPalabrasSeparar words, each ending with a
     ''' space. The inner loop reassigns n, so the outer loop steps one phrase at a time. With 25
