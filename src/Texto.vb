@@ -18,7 +18,7 @@ Public Class Texto
     End Sub
 
     Public Sub crearListaFrases()
-        listaFrases = pasaTextoAFrase(Join(listaPalabras, " "), cantidadPalabrasFrase)
+        listaFrases = pasaTextoAFrase(listaPalabras, cantidadPalabrasFrase)
     End Sub
 
     Public Function cantidadListaFrases() As Integer
@@ -30,15 +30,14 @@ Public Class Texto
     End Function
 
     ''' <summary>
-    ''' Splits text on single spaces into phrases of cantPalabrasSeparar words, each ending with a
+    ''' Groups the words of the text split on single spaces (agregarListaPalabras) into phrases of
+    ''' cantPalabrasSeparar words, each ending with a
     ''' space. The inner loop reassigns n, so the outer loop steps one phrase at a time. With 25
     ''' words and 10 per phrase, the phrases are words 0-9, 10-19 and 20-24.
     ''' </summary>
-    Private Function pasaTextoAFrase(ByVal texto As String, ByVal cantPalabrasSeparar As Integer) As List(Of String)
+    Private Function pasaTextoAFrase(ByVal sep() As String, ByVal cantPalabrasSeparar As Integer) As List(Of String)
 
         Dim listString As New List(Of String)
-        Dim sep() As String
-        sep = Split(texto, " ")
         Dim cfs As Integer
         cfs = sep.Count
         Dim frs As String = ""
