@@ -35,12 +35,11 @@ Module Ayuda
     End Function
 
     ' Starts the search stand-in on a free port with the corpus and makes it the default proxy, as
-    ' http_proxy does for the program. Returns the port.
-    Function buscadorCon(ByRef buscador As Stubs.SearchStandIn, ByVal corpus As String, Optional ByVal limite As Integer = Integer.MaxValue) As Integer
-        Dim puerto As Integer = puertoLibre()
-        buscador = New Stubs.SearchStandIn(corpus, puerto, "", "", limite)
-        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & puerto)
-        Return puerto
+    ' http_proxy does for the program.
+    Function buscadorCon(ByVal corpus As String, Optional ByVal limite As Integer = Integer.MaxValue) As Stubs.SearchStandIn
+        Dim buscador As New Stubs.SearchStandIn(corpus, puertoLibre(), "", "", limite)
+        WebRequest.DefaultWebProxy = New WebProxy("http://127.0.0.1:" & buscador.puerto)
+        Return buscador
     End Function
 
     ' Adds the files through abrirArchivosBtn, answering its dialog with the paths.

@@ -1,9 +1,7 @@
 Public Class BusquedaTests
     <Fact>
     Public Sub ChequeaFraseNoDaUrlSinResultadosNiConOtraMayusculaYDa503CuandoElBuscadorLoResponde()
-        Dim buscador As Stubs.SearchStandIn = Nothing
-        Dim corpus As String = carpetaCon("pagina.txt", "En Verano La Playa Se Llena De Turistas que llegan en autobús")
-        buscadorCon(buscador, corpus, 2)
+        Dim buscador As Stubs.SearchStandIn = buscadorCon(carpetaCon("pagina.txt", "En Verano La Playa Se Llena De Turistas que llegan en autobús"), 2)
         Using form As Form1 = abrirForm1()
             Assert.Equal("", form.chequeaFrase("nadie escribió nunca esta frase "))
             Assert.Equal("", form.chequeaFrase("en verano la playa se llena "))

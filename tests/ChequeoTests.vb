@@ -3,8 +3,7 @@ Public Class ChequeoTests
 
     <Fact>
     Public Sub IniciarMarcaCadaArchivoYListaLasFrasesCopiadasConLaUrlEntera()
-        Dim buscador As Stubs.SearchStandIn = Nothing
-        Dim puerto As Integer = buscadorCon(buscador, carpetaCon("pagina.txt", Pagina))
+        Dim buscador As Stubs.SearchStandIn = buscadorCon(carpetaCon("pagina.txt", Pagina))
         Dim archivos As String = carpetaCon(
             "copiado.txt", "el tren nocturno sale de la estación vieja a las diez y llega a la costa cuando amanece sobre el puerto mi gato duerme en la silla azul del comedor",
             "original.txt", "mi abuela cultivaba tomates enormes en un rincón del patio y los regalaba a todos los vecinos",
@@ -14,7 +13,7 @@ Public Class ChequeoTests
             Assert.Equal({"33%", "100%", "--"}, columna(form.ListView1, 1))
             Assert.Equal({"Procesado", "Procesado", "Error al abrir Archivo"}, columna(form.ListView1, 2))
             Dim copiado As String = Path.Combine(archivos, "copiado.txt")
-            Dim url As String = "http://127.0.0.1:" & puerto & "/pagina.txt"
+            Dim url As String = "http://127.0.0.1:" & buscador.puerto & "/pagina.txt"
             Assert.Equal({copiado, copiado}, columna(form.ListView2, 0))
             Assert.Equal({"el tren nocturno sale de la estación vieja a las ", "diez y llega a la costa cuando amanece sobre el "}, columna(form.ListView2, 1))
             Assert.Equal({url, url}, columna(form.ListView2, 2))
@@ -29,8 +28,7 @@ Public Class ChequeoTests
 
     <Fact>
     Public Sub DetenerParaTrasLaFraseEnCursoYUnNuevoIniciarRetomaElArchivo()
-        Dim buscador As Stubs.SearchStandIn = Nothing
-        buscadorCon(buscador, carpetaCon("pagina.txt", Pagina))
+        Dim buscador As Stubs.SearchStandIn = buscadorCon(carpetaCon("pagina.txt", Pagina))
         Dim archivos As String = carpetaCon("copiado.txt", Pagina)
         Using form As Form1 = abrirForm1()
             agregarArchivos(form, Path.Combine(archivos, "copiado.txt"))

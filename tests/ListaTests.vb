@@ -10,8 +10,7 @@ Public Class ListaTests
 
     <Fact>
     Public Sub FiltrarDejaLosProcesadosPorEncimaDelUmbralYDevuelveEnEsperaLosQueNoTienenPorcentaje()
-        Dim buscador As Stubs.SearchStandIn = Nothing
-        buscadorCon(buscador, carpetaCon("pagina.txt", Pagina))
+        Dim buscador As Stubs.SearchStandIn = buscadorCon(carpetaCon("pagina.txt", Pagina))
         Using form As Form1 = abrirForm1()
             Dim carpeta As String = chequeados(form, "copiado.txt", Pagina, "mitad.txt", Pagina.Substring(0, Pagina.IndexOf(" once")) & " " & Original, "original.txt", Original & " " & Original, "vacio.txt", "")
             Assert.Equal({"0%", "50%", "100%", "--"}, columna(form.ListView1, 1))
@@ -29,8 +28,7 @@ Public Class ListaTests
 
     <Fact>
     Public Sub ExportarCopiaCadaArchivoConSusPalabrasYSuPrecioEnElNombre()
-        Dim buscador As Stubs.SearchStandIn = Nothing
-        buscadorCon(buscador, carpetaCon("pagina.txt", Pagina))
+        Dim buscador As Stubs.SearchStandIn = buscadorCon(carpetaCon("pagina.txt", Pagina))
         Dim salida As String = carpetaCon()
         Using form As Form1 = abrirForm1()
             Dim carpeta As String = chequeados(form, "copiado.txt", Pagina, "original.txt", Original & " " & Original & " " & Original)
