@@ -31,9 +31,9 @@ Public Class Texto
 
     ''' <summary>
     ''' Groups the words of the text split on single spaces (agregarListaPalabras) into phrases of
-    ''' cantPalabrasSeparar words, each ending with a
-    ''' space. The inner loop reassigns n, so the outer loop steps one phrase at a time. With 25
-    ''' words and 10 per phrase, the phrases are words 0-9, 10-19 and 20-24.
+    ''' cantPalabrasSeparar words, each ending with a space. The inner loop reassigns n, so the outer
+    ''' loop steps one phrase at a time. With 25 words and 10 per phrase, the phrases are words 0-9,
+    ''' 10-19 and 20-24.
     ''' </summary>
     Private Function pasaTextoAFrase(ByVal sep() As String, ByVal cantPalabrasSeparar As Integer) As List(Of String)
 

@@ -1,9 +1,7 @@
-Imports System.Reflection
-
 Public Class ArranqueTests
     <Fact>
     Public Sub ElArranqueAbreForm1ConSusValoresIniciales()
-        Using form As Form1 = Ayuda.abrirForm1()
+        Using form As Form1 = abrirForm1()
             Assert.Equal(75D, form.NumericUpDown1.Value)
             Assert.Equal(0, form.TrackBar1.Value)
             Assert.Equal(10, form.TrackBar2.Value)
