@@ -7,11 +7,16 @@ Public Class ChequeoTests
         Dim archivos As String = carpetaCon(
             "copiado.txt", "el tren nocturno sale de la estación vieja a las diez y llega a la costa cuando amanece sobre el puerto mi gato duerme en la silla azul del comedor",
             "original.txt", "mi abuela cultivaba tomates enormes en un rincón del patio y los regalaba a todos los vecinos",
+            "borrado.txt", "un archivo que se borra antes de iniciar",
+            "palabra.txt", "hola",
             "vacio.txt", "")
         Using form As Form1 = abrirForm1()
-            chequear(form, {"copiado.txt", "original.txt", "vacio.txt"}.Select(Function(a) Path.Combine(archivos, a)).ToArray())
-            Assert.Equal({"33%", "100%", "--"}, columna(form.ListView1, 1))
-            Assert.Equal({"Procesado", "Procesado", "Error al abrir Archivo"}, columna(form.ListView1, 2))
+            agregarArchivos(form, {"copiado.txt", "original.txt", "borrado.txt", "palabra.txt", "vacio.txt"}.Select(Function(a) Path.Combine(archivos, a)).ToArray())
+            File.Delete(Path.Combine(archivos, "borrado.txt"))
+            form.iniciarBtn.PerformClick()
+            esperar(Function() form.iniciarBtn.Enabled)
+            Assert.Equal({"33%", "100%", "--", "--", "--"}, columna(form.ListView1, 1))
+            Assert.Equal({"Procesado", "Procesado", "Error al abrir Archivo", "Error al abrir Archivo", "Error al abrir Archivo"}, columna(form.ListView1, 2))
             Dim copiado As String = Path.Combine(archivos, "copiado.txt")
             Dim url As String = "http://127.0.0.1:" & buscador.puerto & "/pagina.txt"
             Assert.Equal({copiado, copiado}, columna(form.ListView2, 0))
@@ -44,6 +49,13 @@ Public Class ChequeoTests
             form.iniciarBtn.PerformClick()
             esperar(Function() form.iniciarBtn.Enabled)
             Assert.Equal({"0%", "Procesado"}, {form.ListView1.Items(0).SubItems(1).Text, form.ListView1.Items(0).SubItems(2).Text})
+            ' With no result page, as when the search can't be reached, the run stops with "Error en la conexión." and the file is not counted.
+            buscador.detener()
+            agregarArchivos(form, Path.Combine(archivos, "copiado.txt"))
+            responderDialogo(form, "OK")
+            form.iniciarBtn.PerformClick()
+            esperar(Function() form.chequearBtn.Enabled)
+            Assert.Equal({"--", "En proceso"}, {form.ListView1.Items(1).SubItems(1).Text, form.ListView1.Items(1).SubItems(2).Text})
         End Using
         buscador.detener()
     End Sub

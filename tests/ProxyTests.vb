@@ -23,21 +23,26 @@ Public Class ProxyTests
     End Sub
 
     <Fact>
-    Public Sub UnProxyQueResponde503SeMarcaYLaBusquedaSigueConElSiguiente()
+    Public Sub UnProxyQueResponde503SeMarcaYLaFraseSeBuscaDeNuevoConElSiguiente()
         Dim Pagina As String = String.Join(" ", Enumerable.Range(1, 50).Select(Function(i) "palabra" & i))
         Dim corpus As String = carpetaCon("pagina.txt", Pagina)
-        ' Each allows the check and one phrase.
-        Dim proxies = {2, 2, Integer.MaxValue}.Select(Function(limite) New Stubs.SearchStandIn(corpus, puertoLibre(), "ana", "clave", limite)).ToArray()
+        ' The first allows only the check, the second the check and one phrase.
+        Dim proxies = {1, 2, Integer.MaxValue}.Select(Function(limite) New Stubs.SearchStandIn(corpus, puertoLibre(), "ana", "clave", limite)).ToArray()
         Dim archivos As String = carpetaCon("copiado.txt", Pagina)
         Using form As Form1 = abrirForm1()
-            pegarYChequear(form, proxies.Select(Function(p) p.puerto & ":ana:clave").ToArray())
             agregarArchivos(form, Path.Combine(archivos, "copiado.txt"))
             form.usarProxyChk.Checked = True
+            ' With proxies on and none listed, Iniciar warns and starts nothing.
+            responderDialogo(form, "OK")
+            form.iniciarBtn.PerformClick()
+            Assert.Equal({True, "En espera"}, {form.iniciarBtn.Enabled, form.ListView1.Items(0).SubItems(2).Text})
+            pegarYChequear(form, proxies.Select(Function(p) p.puerto & ":ana:clave").ToArray())
             form.iniciarBtn.PerformClick()
             esperar(Function() form.iniciarBtn.Enabled)
             Assert.Equal({"503", "503", "200"}, columna(form.proxyLV, 3))
-            Assert.Equal({"40%", "Procesado"}, {form.ListView1.Items(0).SubItems(1).Text, form.ListView1.Items(0).SubItems(2).Text})
-            Assert.Equal(proxies.Select(Function(p) "http://127.0.0.1:" & p.puerto & "/pagina.txt"), columna(form.ListView2, 2))
+            ' Each phrase that met a 503 is searched again through the next proxy.
+            Assert.Equal({"0%", "Procesado"}, {form.ListView1.Items(0).SubItems(1).Text, form.ListView1.Items(0).SubItems(2).Text})
+            Assert.Equal({1, 2, 2, 2, 2}.Select(Function(p) "http://127.0.0.1:" & proxies(p).puerto & "/pagina.txt"), columna(form.ListView2, 2))
         End Using
         For Each proxy In proxies
             proxy.detener()
