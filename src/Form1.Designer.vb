@@ -63,7 +63,7 @@ Partial Class Form1
         Me.ColumnHeader9 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.ColumnHeader10 = CType(New System.Windows.Forms.ColumnHeader(), System.Windows.Forms.ColumnHeader)
         Me.ProxyContMen = New System.Windows.Forms.ContextMenuStrip(Me.components)
-        Me.PegasDesdePortapapelesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PegarDesdePortapapelesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EliminarTodoToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.EliminarProxyRechazadosToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ListView2 = New System.Windows.Forms.ListView()
@@ -465,15 +465,15 @@ Partial Class Form1
         '
         'ProxyContMen
         '
-        Me.ProxyContMen.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PegasDesdePortapapelesToolStripMenuItem, Me.EliminarTodoToolStripMenuItem, Me.EliminarProxyRechazadosToolStripMenuItem})
+        Me.ProxyContMen.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PegarDesdePortapapelesToolStripMenuItem, Me.EliminarTodoToolStripMenuItem, Me.EliminarProxyRechazadosToolStripMenuItem})
         Me.ProxyContMen.Name = "ProxyContMen"
         Me.ProxyContMen.Size = New System.Drawing.Size(215, 70)
         '
-        'PegasDesdePortapapelesToolStripMenuItem
+        'PegarDesdePortapapelesToolStripMenuItem
         '
-        Me.PegasDesdePortapapelesToolStripMenuItem.Name = "PegasDesdePortapapelesToolStripMenuItem"
-        Me.PegasDesdePortapapelesToolStripMenuItem.Size = New System.Drawing.Size(214, 22)
-        Me.PegasDesdePortapapelesToolStripMenuItem.Text = "Pegar desde Portapapeles"
+        Me.PegarDesdePortapapelesToolStripMenuItem.Name = "PegarDesdePortapapelesToolStripMenuItem"
+        Me.PegarDesdePortapapelesToolStripMenuItem.Size = New System.Drawing.Size(214, 22)
+        Me.PegarDesdePortapapelesToolStripMenuItem.Text = "Pegar desde Portapapeles"
         '
         'EliminarTodoToolStripMenuItem
         '
@@ -578,7 +578,7 @@ Partial Class Form1
     Friend WithEvents ColumnHeader9 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ColumnHeader10 As System.Windows.Forms.ColumnHeader
     Friend WithEvents ProxyContMen As System.Windows.Forms.ContextMenuStrip
-    Friend WithEvents PegasDesdePortapapelesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PegarDesdePortapapelesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EliminarTodoToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents EliminarProxyRechazadosToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents usarProxyChk As System.Windows.Forms.CheckBox

@@ -8,7 +8,7 @@ Public Class LV
         contListaLV.Add(registro)
     End Sub
 
-    Public Sub elimianrContListaLV()
+    Public Sub eliminarContListaLV()
         contListaLV.Clear()
     End Sub
 

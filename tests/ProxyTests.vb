@@ -2,7 +2,7 @@ Public Class ProxyTests
     ' Pastes the proxies as "127.0.0.1:port:user:password" lines, with a line that is not one, and checks them.
     Private Sub pegarYChequear(ByVal form As Form1, ParamArray lineas() As String)
         Clipboard.SetText(String.Join(vbCrLf, lineas.Select(Function(l) "127.0.0.1:" & l).Concat({"sin-clave:8080"})))
-        form.PegasDesdePortapapelesToolStripMenuItem.PerformClick()
+        form.PegarDesdePortapapelesToolStripMenuItem.PerformClick()
         form.chequearBtn.PerformClick()
         esperar(Function() Not columna(form.proxyLV, 3).Any(Function(e) e = "En espera" OrElse e = "En proceso"))
     End Sub
